@@ -51,6 +51,11 @@ Public Module globalvariables
     Public GlobalActivatePro As String = "False"
 
     ''' <summary>
+    ''' Whether the organisers leave the desktop icons shown
+    ''' </summary>
+    Public PublicOrganiserShowDesktopIcons As Boolean = True
+
+    ''' <summary>
     ''' Detects if the app is running from the Microsoft Store (MSIX) version
     ''' </summary>
     Public Function IsMicrosoftStoreVersion() As Boolean

@@ -1,0 +1,120 @@
+Imports System.IO
+
+Public Class Form1
+
+    ''' <summary>
+    ''' The settings file that this window writes whole and PhoenixOrganiserForm reads back.
+    ''' </summary>
+    Private ReadOnly ConfigFolder As String = localappdata & "\ValdaNix\Phoenix Customizer"
+
+    ''' <summary>
+    ''' Every page setting: the CheckBoxes, TrackBars, ComboBoxes and PictureBoxes, the background
+    ''' colour label and the custom image box.
+    ''' </summary>
+    Private Iterator Function SettingControls(parent As Control) As IEnumerable(Of Control)
+        For Each item As Control In parent.Controls
+            If TypeOf item Is CheckBox OrElse TypeOf item Is TrackBar OrElse TypeOf item Is ComboBox OrElse TypeOf item Is PictureBox OrElse
+               item Is Phoenix_Organiser_Background_Color_Label OrElse item Is Phoenix_Organiser_Custom_Image_TextBox Then
+                Yield item
+            End If
+            For Each child As Control In SettingControls(item)
+                Yield child
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Checked for a CheckBox, Value for a TrackBar, ImageLocation for a PictureBox, else Text.
+    ''' </summary>
+    Private Property SettingValue(setting As Control) As String
+        Get
+            If TypeOf setting Is CheckBox Then Return CType(setting, CheckBox).Checked
+            If TypeOf setting Is TrackBar Then Return CType(setting, TrackBar).Value
+            If TypeOf setting Is PictureBox Then Return CType(setting, PictureBox).ImageLocation
+            Return setting.Text
+        End Get
+        Set(value As String)
+            If TypeOf setting Is CheckBox Then
+                CType(setting, CheckBox).Checked = value
+            ElseIf TypeOf setting Is TrackBar Then
+                CType(setting, TrackBar).Value = value
+            ElseIf TypeOf setting Is PictureBox Then
+                CType(setting, PictureBox).ImageLocation = value
+            Else
+                setting.Text = value
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Writes config.txt whole, one "name=value" line a setting.
+    ''' </summary>
+    Public Sub SaveSettingsSub()
+        Dim lines As New List(Of String)
+        For Each setting As Control In SettingControls(Me)
+            lines.Add(setting.Name & "=" & SettingValue(setting))
+        Next
+        Directory.CreateDirectory(ConfigFolder)
+        File.WriteAllLines(ConfigFolder & "\config.txt", lines)
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.BackColor = Color.FromArgb(35, 35, 35)
+        Main_Sidebar_Panel.BackColor = Color.FromArgb(25, 25, 25)
+        If File.Exists(ConfigFolder & "\config.txt") Then
+            For Each line As String In File.ReadLines(ConfigFolder & "\config.txt")
+                Dim key As String = line.Split("="c)(0)
+                Dim value As String = line.Substring(key.Length + 1)
+                For Each setting As Control In Controls.Find(key, True)
+                    SettingValue(setting) = value
+                Next
+            Next
+        End If
+    End Sub
+
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        SaveSettingsSub()
+    End Sub
+
+    Private Sub Main_Sidebar_Organiser_Label_Click(sender As Object, e As EventArgs) Handles Main_Sidebar_Organiser_Label.Click
+        Phoenix_Organiser_Panel.BringToFront()
+    End Sub
+
+    Private Sub Main_Sidebar_Widget_Label_Click(sender As Object, e As EventArgs) Handles Main_Sidebar_Widget_Label.Click
+        Phoenix_Widget_Panel.BringToFront()
+    End Sub
+
+    Private Sub Main_Sidebar_Links_Label_Click(sender As Object, e As EventArgs) Handles Main_Sidebar_Links_Label.Click
+        Phoenix_Links_Panel.BringToFront()
+    End Sub
+
+    Private Sub Main_Sidebar_Taskbar_Label_Click(sender As Object, e As EventArgs) Handles Main_Sidebar_Taskbar_Label.Click
+        Phoenix_Taskbar_Panel.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Public because the licence notice opens the Settings page through it, with the main window
+    ''' shown and activated.
+    ''' </summary>
+    Public Sub Main_Sidebar_Settings_Label_Click(sender As Object, e As EventArgs) Handles Main_Sidebar_Settings_Label.Click
+        Me.Show()
+        Me.Activate()
+        Settings_Panel.BringToFront()
+    End Sub
+
+    Private Sub Phoenix_Organiser_Background_Color_ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Phoenix_Organiser_Background_Color_ComboBox.SelectedIndexChanged
+        Phoenix_Organiser_Background_Color_Label.Text = Phoenix_Organiser_Background_Color_ComboBox.Text
+        Phoenix_Organiser_Background_Color_Label.BackColor = Color.FromName(Phoenix_Organiser_Background_Color_ComboBox.Text)
+    End Sub
+
+    Private Sub Phoenix_Organiser_Custom_Folder_PictureBox_Click(sender As Object, e As EventArgs) Handles Phoenix_Organiser_Custom_Folder_PictureBox.Click
+        Dim picker As New OpenFileDialog()
+        If picker.ShowDialog() = DialogResult.OK Then
+            Phoenix_Organiser_Custom_Folder_PictureBox.ImageLocation = picker.FileName
+        End If
+    End Sub
+
+    Private Sub Phoenix_Taskbar_Open_Button_Click(sender As Object, e As EventArgs) Handles Phoenix_Taskbar_Open_Button.Click
+        PhoenixTaskbarForm.Show()
+    End Sub
+End Class
