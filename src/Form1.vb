@@ -54,6 +54,13 @@ Public Class Form1
         For Each setting As Control In SettingControls(Me)
             lines.Add(setting.Name & "=" & SettingValue(setting))
         Next
+        For Each organiser As PhoenixOrganiserForm In OpenOrganisers()
+            lines.Add("PhoenixOrganiserSize=" & organiser.Name & "##" & organiser.Width & "##" & organiser.Height)
+            lines.Add("PhoenixOrganiserPosition=" & organiser.Name & "##" & organiser.Left & "##" & organiser.Top)
+            For Each item As ListViewItem In organiser.ListView1.Items
+                lines.Add("PhoenixOrganiserList=" & organiser.Name & "##" & item.Index & "##" & item.Text & "##" & item.Tag)
+            Next
+        Next
         Directory.CreateDirectory(ConfigFolder)
         File.WriteAllLines(ConfigFolder & "\config.txt", lines)
     End Sub
@@ -61,15 +68,42 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.BackColor = Color.FromArgb(35, 35, 35)
         Main_Sidebar_Panel.BackColor = Color.FromArgb(25, 25, 25)
+        Dim organiserNames As New List(Of String)
         If File.Exists(ConfigFolder & "\config.txt") Then
             For Each line As String In File.ReadLines(ConfigFolder & "\config.txt")
                 Dim key As String = line.Split("="c)(0)
                 Dim value As String = line.Substring(key.Length + 1)
+                Dim fields() As String = value.Split(New String() {"##"}, StringSplitOptions.None)
+                If key = "PhoenixOrganiserSize" Then organiserNames.Add(fields(0))
                 For Each setting As Control In Controls.Find(key, True)
                     SettingValue(setting) = value
                 Next
             Next
         End If
+        ' Each organiser reads its own items, size and position from config.txt as it loads.
+        For Each organiserName As String In organiserNames
+            ShowOrganiser(organiserName)
+        Next
+    End Sub
+
+    Private Function OpenOrganisers() As List(Of PhoenixOrganiserForm)
+        Return Application.OpenForms.OfType(Of PhoenixOrganiserForm)().ToList()
+    End Function
+
+    ''' <summary>
+    ''' An organiser loads with opacity 0 unless OrganiserVisable is "True" when it loads.
+    ''' </summary>
+    Private Sub ShowOrganiser(organiserName As String)
+        OrganiserVisable = "True"
+        Dim organiser As New PhoenixOrganiserForm With {.Name = organiserName}
+        organiser.Show()
+    End Sub
+
+    Private Sub Phoenix_Organiser_Create_Button_Click(sender As Object, e As EventArgs) Handles Phoenix_Organiser_Create_Button.Click
+        Dim organiserName As String = Phoenix_Organiser_Name_TextBox.Text
+        If organiserName = "" OrElse OpenOrganisers().Exists(Function(organiser) organiser.Name = organiserName) Then Exit Sub
+        ShowOrganiser(organiserName)
+        SaveSettingsSub()
     End Sub
 
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

@@ -22,3 +22,47 @@ Module Helpers
         Return MyProject.Forms.Form1
     End Function
 End Module
+
+''' <summary>
+''' Reaches what the program keeps private: its event handlers, and the desktop stand-in's state.
+''' </summary>
+Module Reach
+
+    <Runtime.InteropServices.DllImport("user32.dll")>
+    Private Function FindWindowEx(parent As IntPtr, childAfter As IntPtr, className As String, windowName As String) As IntPtr
+    End Function
+
+    <Runtime.InteropServices.DllImport("user32.dll")>
+    Private Function ShowWindow(window As IntPtr, command As Integer) As Boolean
+    End Function
+
+    ''' <summary>
+    ''' Asks the desktop stand-in whether its icons are shown, leaving them as they were.
+    ''' </summary>
+    Public Function DesktopIconsShown() As Boolean
+        Dim desktop As IntPtr = FindWindowEx(IntPtr.Zero, IntPtr.Zero, "Progman", Nothing)
+        Dim icons As IntPtr = FindWindowEx(FindWindowEx(desktop, IntPtr.Zero, "SHELLDLL_DefView", Nothing), IntPtr.Zero, "SysListView32", Nothing)
+        Dim shown As Boolean = ShowWindow(icons, 5)
+        If Not shown Then ShowWindow(icons, 0)
+        Return shown
+    End Function
+
+    ''' <summary>
+    ''' Calls a form's own handler, as the event it handles would.
+    ''' </summary>
+    Public Sub Raise(form As Form, handler As String, e As EventArgs)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {Nothing, e})
+    End Sub
+
+    Public Function FileDrop(ParamArray paths() As String) As DragEventArgs
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, paths), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+    End Function
+
+    Public Function Organiser(organiserName As String) As PhoenixOrganiserForm
+        Return Application.OpenForms.OfType(Of PhoenixOrganiserForm)().Single(Function(form) form.Name = organiserName)
+    End Function
+
+    Public Function ConfigLines() As String()
+        Return File.ReadAllLines(Path.Combine(ConfigFolder, "config.txt"))
+    End Function
+End Module
