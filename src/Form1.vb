@@ -54,6 +54,13 @@ Public Class Form1
         For Each setting As Control In SettingControls(Me)
             lines.Add(setting.Name & "=" & SettingValue(setting))
         Next
+        For Each link As ListViewItem In Phoenix_Links_Shortcut_List_ListView.Items
+            Dim position As Point = link.Tag
+            lines.Add("PhoenixLink=" & link.Text & "##" & link.ToolTipText & "##" & position.X & "##" & position.Y)
+        Next
+        For Each item As ListViewItem In Phoenix_Widget_ListView1_Example.Items
+            lines.Add("PhoenixWidgetItem=" & item.Text & "##" & item.Tag)
+        Next
         For Each organiser As PhoenixOrganiserForm In OpenOrganisers()
             lines.Add("PhoenixOrganiserSize=" & organiser.Name & "##" & organiser.Width & "##" & organiser.Height)
             lines.Add("PhoenixOrganiserPosition=" & organiser.Name & "##" & organiser.Left & "##" & organiser.Top)
@@ -74,7 +81,14 @@ Public Class Form1
                 Dim key As String = line.Split("="c)(0)
                 Dim value As String = line.Substring(key.Length + 1)
                 Dim fields() As String = value.Split(New String() {"##"}, StringSplitOptions.None)
-                If key = "PhoenixOrganiserSize" Then organiserNames.Add(fields(0))
+                Select Case key
+                    Case "PhoenixLink"
+                        AddLink(fields(0), fields(1), New Point(fields(2), fields(3)))
+                    Case "PhoenixWidgetItem"
+                        AddWidgetItem(fields(0), fields(1))
+                    Case "PhoenixOrganiserSize"
+                        organiserNames.Add(fields(0))
+                End Select
                 For Each setting As Control In Controls.Find(key, True)
                     SettingValue(setting) = value
                 Next
@@ -141,11 +155,49 @@ Public Class Form1
         Phoenix_Organiser_Background_Color_Label.BackColor = Color.FromName(Phoenix_Organiser_Background_Color_ComboBox.Text)
     End Sub
 
-    Private Sub Phoenix_Organiser_Custom_Folder_PictureBox_Click(sender As Object, e As EventArgs) Handles Phoenix_Organiser_Custom_Folder_PictureBox.Click
+    Private Sub Picture_PictureBox_Click(sender As Object, e As EventArgs) Handles Phoenix_Organiser_Custom_Folder_PictureBox.Click, Phoenix_Widget_Top_Icon_PictureBox_Example.Click
         Dim picker As New OpenFileDialog()
         If picker.ShowDialog() = DialogResult.OK Then
-            Phoenix_Organiser_Custom_Folder_PictureBox.ImageLocation = picker.FileName
+            CType(sender, PictureBox).ImageLocation = picker.FileName
         End If
+    End Sub
+
+    Private Sub AddWidgetItem(itemText As String, targetPath As String)
+        Phoenix_Widget_ListView1_Example.Items.Add(New ListViewItem(itemText) With {.ImageKey = itemText, .Tag = targetPath})
+    End Sub
+
+    Private Sub Phoenix_Widget_ListView1_Example_DragEnter(sender As Object, e As DragEventArgs) Handles Phoenix_Widget_ListView1_Example.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            e.Effect = DragDropEffects.Copy
+        End If
+    End Sub
+
+    Private Sub Phoenix_Widget_ListView1_Example_DragDrop(sender As Object, e As DragEventArgs) Handles Phoenix_Widget_ListView1_Example.DragDrop
+        For Each targetPath As String In CType(e.Data.GetData(DataFormats.FileDrop), String())
+            AddWidgetItem(Path.GetFileName(targetPath), targetPath)
+        Next
+    End Sub
+
+    Private Sub Phoenix_Widget_Open_Button_Click(sender As Object, e As EventArgs) Handles Phoenix_Widget_Open_Button.Click
+        Dim widget As New PhoenixWidgetForm()
+        widget.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The links bar shows each link at the Point in its Tag and starts the target in its
+    ''' ToolTipText.
+    ''' </summary>
+    Private Sub AddLink(linkName As String, target As String, position As Point)
+        Phoenix_Links_Shortcut_List_ListView.Items.Add(New ListViewItem(linkName) With {.ToolTipText = target, .Tag = position})
+    End Sub
+
+    Private Sub Phoenix_Links_Add_Button_Click(sender As Object, e As EventArgs) Handles Phoenix_Links_Add_Button.Click
+        If Phoenix_Links_Name_TextBox.Text = "" OrElse Phoenix_Links_Target_TextBox.Text = "" Then Exit Sub
+        AddLink(Phoenix_Links_Name_TextBox.Text, Phoenix_Links_Target_TextBox.Text, New Point(10 + 100 * Phoenix_Links_Shortcut_List_ListView.Items.Count, 10))
+    End Sub
+
+    Private Sub Phoenix_Links_Open_Button_Click(sender As Object, e As EventArgs) Handles Phoenix_Links_Open_Button.Click
+        PhoenixLinksForm.Show()
     End Sub
 
     Private Sub Phoenix_Taskbar_Open_Button_Click(sender As Object, e As EventArgs) Handles Phoenix_Taskbar_Open_Button.Click

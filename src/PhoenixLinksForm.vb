@@ -8,7 +8,7 @@ Public Class PhoenixLinksForm
         For Each item As ListViewItem In Form1.Phoenix_Links_Shortcut_List_ListView.Items
             Dim newLabel As New Label()
             newLabel.Name = item.ToString
-            newLabel.Text = item.ToString
+            newLabel.Text = item.Text
             newLabel.Tag = item.ToolTipText
             newLabel.AutoSize = True
             newLabel.ForeColor = Color.WhiteSmoke
@@ -31,7 +31,13 @@ Public Class PhoenixLinksForm
 
     ' Label Click Event
     Private Sub Label_MouseClick(sender As Object, e As MouseEventArgs)
-
+        ' The label's Tag holds the link's target.
+        Dim target As String = CType(sender, Label).Tag
+        Try
+            Process.Start(target)
+        Catch ex As Exception
+            MsgBox("Failed to start " & target)
+        End Try
     End Sub
     ' Drag Label Variables
     Private isDragging As Boolean = False

@@ -17,6 +17,8 @@ Module Helpers
     ''' and shows a new one, which runs Form1_Load.
     ''' </summary>
     Public Function StartMainWindow() As Form1
+        ' Nothing pumps this thread's messages, so nothing may wait on a message to it.
+        WindowsFormsSynchronizationContext.AutoInstall = False
         MyProject.Forms.Form1 = Nothing
         MyProject.Forms.Form1.Show()
         Return MyProject.Forms.Form1
@@ -50,8 +52,8 @@ Module Reach
     ''' <summary>
     ''' Calls a form's own handler, as the event it handles would.
     ''' </summary>
-    Public Sub Raise(form As Form, handler As String, e As EventArgs)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {Nothing, e})
+    Public Sub Raise(form As Form, handler As String, e As EventArgs, Optional sender As Object = Nothing)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {sender, e})
     End Sub
 
     Public Function FileDrop(ParamArray paths() As String) As DragEventArgs
