@@ -98,6 +98,13 @@ Public Class Form1
         For Each organiserName As String In organiserNames
             ShowOrganiser(organiserName)
         Next
+        Settings_Update_Button.Visible = Not IsMSStoreBuild
+        ' An older activation file only brings up the notice; it activates nothing.
+        If File.Exists(ConfigFolder & "\activation.txt") Then
+            ActivateProForm.Show()
+        End If
+        ' After the settings are read, so the saved share-usage box decides.
+        Analytics.SendEvent("Open")
     End Sub
 
     Private Function OpenOrganisers() As List(Of PhoenixOrganiserForm)
@@ -198,6 +205,10 @@ Public Class Form1
 
     Private Sub Phoenix_Links_Open_Button_Click(sender As Object, e As EventArgs) Handles Phoenix_Links_Open_Button.Click
         PhoenixLinksForm.Show()
+    End Sub
+
+    Private Sub Settings_Update_Button_Click(sender As Object, e As EventArgs) Handles Settings_Update_Button.Click
+        UpdatingForm.Show()
     End Sub
 
     Private Sub Phoenix_Taskbar_Open_Button_Click(sender As Object, e As EventArgs) Handles Phoenix_Taskbar_Open_Button.Click

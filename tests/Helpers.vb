@@ -52,7 +52,7 @@ Module Reach
     ''' <summary>
     ''' Calls a form's own handler, as the event it handles would.
     ''' </summary>
-    Public Sub Raise(form As Form, handler As String, e As EventArgs, Optional sender As Object = Nothing)
+    Public Sub Raise(form As Object, handler As String, e As EventArgs, Optional sender As Object = Nothing)
         form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {sender, e})
     End Sub
 
