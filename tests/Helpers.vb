@@ -3,6 +3,11 @@
 ''' </summary>
 Module Helpers
 
+    Sub New()
+        ' Nothing pumps the test threads' messages, so nothing may wait on a message to them.
+        WindowsFormsSynchronizationContext.AutoInstall = False
+    End Sub
+
     Public ReadOnly ConfigFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "ValdaNix", "Phoenix Customizer")
 
     ''' <summary>
@@ -17,8 +22,6 @@ Module Helpers
     ''' and shows a new one, which runs Form1_Load.
     ''' </summary>
     Public Function StartMainWindow() As Form1
-        ' Nothing pumps this thread's messages, so nothing may wait on a message to it.
-        WindowsFormsSynchronizationContext.AutoInstall = False
         MyProject.Forms.Form1 = Nothing
         MyProject.Forms.Form1.Show()
         Return MyProject.Forms.Form1
