@@ -7,7 +7,7 @@ Public Class PhoenixLinksForm
         ' and a Point stored in the item's Tag sets the label position.
         For Each item As ListViewItem In Form1.Phoenix_Links_Shortcut_List_ListView.Items
             Dim newLabel As New Label()
-            newLabel.Name = item.ToString
+            newLabel.Name = item.Text
             newLabel.Text = item.Text
             newLabel.Tag = item.ToolTipText
             newLabel.AutoSize = True

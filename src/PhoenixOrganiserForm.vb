@@ -141,6 +141,7 @@ Public Class PhoenixOrganiserForm
         End If
         If Form1.Phoenix_Organiser_Unfocus2_CheckBox.Checked = True Then
             IsUnfocus2Enabled = "True"
+            PublicOrganiserShowDesktopIcons = False
             SetDesktopIconsVisibility(False)
         End If
         ' Specify the path to the external text file
@@ -160,7 +161,7 @@ Public Class PhoenixOrganiserForm
                 ThisModule = result
                 Path.GetFileNameWithoutExtension(ThisModule)
                 ' Process the organiser items stored for this organiser
-                Dim pattern As String = "\b" & Regex.Escape("PhoenixOrganiserList=" & Me.Name) & "\b"
+                Dim pattern As String = "\b" & Regex.Escape("PhoenixOrganiserList=" & Me.Name & "##")
                 If Regex.IsMatch(searchString, pattern) Then
                     ' Replace the setting name with an empty string
                     ThisModule = ThisModule.Replace("PhoenixOrganiserList=" & Me.Name, "")
@@ -187,9 +188,11 @@ Public Class PhoenixOrganiserForm
                             If Directory.Exists(fields(3)) Then
                                 Dim folderIcon As Icon = Icon.ExtractAssociatedIcon(Form1.Phoenix_Organiser_Custom_Folder_PictureBox.ImageLocation)
                                 ImageList1.Images.Add(fields(2), CType(folderIcon.ToBitmap(), Image))
+                                folderIcon.Dispose()
                             Else
                                 Dim Icon As Icon = Icon.ExtractAssociatedIcon(fields(3))
                                 ImageList1.Images.Add(fields(2), CType(Icon.ToBitmap(), Image))
+                                Icon.Dispose()
                             End If
                         Catch ex As Exception
                         End Try
@@ -198,7 +201,7 @@ Public Class PhoenixOrganiserForm
                 End If
 
                 ' Process the size stored for this organiser
-                Dim pattern2 As String = "\b" & Regex.Escape("PhoenixOrganiserSize=" & Me.Name) & "\b"
+                Dim pattern2 As String = "\b" & Regex.Escape("PhoenixOrganiserSize=" & Me.Name & "##")
                 If Regex.IsMatch(searchString, pattern2) Then
                     ' Replace the setting name with an empty string
                     ThisModule = ThisModule.Replace("PhoenixOrganiserSize=" & Me.Name, "")
@@ -218,7 +221,7 @@ Public Class PhoenixOrganiserForm
                 End If
 
                 ' Process the position stored for this organiser
-                Dim pattern3 As String = "\b" & Regex.Escape("PhoenixOrganiserPosition=" & Me.Name) & "\b"
+                Dim pattern3 As String = "\b" & Regex.Escape("PhoenixOrganiserPosition=" & Me.Name & "##")
                 If Regex.IsMatch(searchString, pattern3) Then
                     ' Replace the setting name with an empty string
                     ThisModule = ThisModule.Replace("PhoenixOrganiserPosition=" & Me.Name, "")
@@ -304,6 +307,7 @@ Public Class PhoenixOrganiserForm
         End If
         If Form1.Phoenix_Organiser_Unfocus2_CheckBox.Checked = True Then
             Me.Opacity = 0.8
+            PublicOrganiserShowDesktopIcons = True
             SetDesktopIconsVisibility(True)
         End If
     End Sub
@@ -314,6 +318,7 @@ Public Class PhoenixOrganiserForm
         End If
         If Form1.Phoenix_Organiser_Unfocus2_CheckBox.Checked = True Then
             Me.Opacity = 0.5
+            PublicOrganiserShowDesktopIcons = False
             SetDesktopIconsVisibility(False)
         End If
     End Sub
@@ -337,6 +342,7 @@ Public Class PhoenixOrganiserForm
         End If
         If Form1.Phoenix_Organiser_Unfocus2_CheckBox.Checked = True Then
             Me.Opacity = 0.8
+            PublicOrganiserShowDesktopIcons = True
             SetDesktopIconsVisibility(True)
         End If
     End Sub
@@ -347,6 +353,7 @@ Public Class PhoenixOrganiserForm
         End If
         If Form1.Phoenix_Organiser_Unfocus2_CheckBox.Checked = True Then
             Me.Opacity = 0.5
+            PublicOrganiserShowDesktopIcons = False
             SetDesktopIconsVisibility(False)
         End If
     End Sub
@@ -390,9 +397,11 @@ Public Class PhoenixOrganiserForm
                 If Directory.Exists(targetPath) Then
                     Dim folderIcon As Icon = Icon.ExtractAssociatedIcon(Form1.Phoenix_Organiser_Custom_Folder_PictureBox.ImageLocation)
                     ImageList1.Images.Add(fileName, CType(folderIcon.ToBitmap(), Image))
+                    folderIcon.Dispose()
                 Else
                     Dim Icon As Icon = Icon.ExtractAssociatedIcon(targetPath)
                     ImageList1.Images.Add(fileName, CType(Icon.ToBitmap(), Image))
+                    Icon.Dispose()
                 End If
             Catch ex As Exception
             End Try
@@ -414,15 +423,17 @@ Public Class PhoenixOrganiserForm
             ' Both the start point and the start size are taken at press time. Each move resizes
             ' from them, not from the last move. For example, starting at (10,5) and moving to
             ' (40,15) grows the form by 30x10.
-            MousePosStart = e.Location
+            MousePosStart = Resize_Form_Label.PointToScreen(e.Location)
             InitialFormSize = Me.Size
         End If
     End Sub
 
     Private Sub Resize_Form_Label_MouseMove(sender As Object, e As MouseEventArgs) Handles Resize_Form_Label.MouseMove
         If FormResizing Then
-            Dim deltaX As Integer = e.X - MousePosStart.X
-            Dim deltaY As Integer = e.Y - MousePosStart.Y
+            ' On the screen, as the grip moves with the form it resizes.
+            Dim mousePos As Point = Resize_Form_Label.PointToScreen(e.Location)
+            Dim deltaX As Integer = mousePos.X - MousePosStart.X
+            Dim deltaY As Integer = mousePos.Y - MousePosStart.Y
             Me.Size = New Size(InitialFormSize.Width + deltaX, InitialFormSize.Height + deltaY)
         End If
     End Sub
@@ -462,10 +473,9 @@ Public Class PhoenixOrganiserForm
             If Collapse_ToolStripMenuItem.Text = "Uncollapse Organiser" Then
                 Me.Height = "260"
                 Collapse_ToolStripMenuItem.Text = "Collapse Organiser"
-            Else
-                Form1.SaveSettingsSub()
             End If
         End If
+        Form1.SaveSettingsSub()
     End Sub
 
     Private Sub Remove_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Remove_ToolStripMenuItem.Click

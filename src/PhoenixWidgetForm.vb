@@ -32,10 +32,12 @@ Public Class PhoenixWidgetForm
                 If Directory.Exists(realTag) Then
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(Form1.Phoenix_Organiser_Custom_Folder_PictureBox.ImageLocation)
                     Me.ImageList1.Images.Add(keyname, ico.ToBitmap)
+                    ico.Dispose()
 
                 Else
                     Dim ico As Icon = Icon.ExtractAssociatedIcon(realTag)
                     Me.ImageList1.Images.Add(keyname, ico.ToBitmap)
+                    ico.Dispose()
                 End If
 
             Catch ex As Exception

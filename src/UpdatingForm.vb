@@ -28,6 +28,9 @@ Public Class UpdatingForm
             Client.DownloadFile(URL, LocalFile)
         Catch ex As Exception
             Update_Message_Label.Text = "The update encountered an error! Wait a moment to allow the update to run again. If you see this error message again then please download the latest update manually from our website. Please contact our support email for further assistance if neeeded. ERROR CODE: 01"
+            ' The message stays up; there is no installer to run.
+            Update_Timer.Stop()
+            Exit Sub
         End Try
         Dim CustomizerApp As String = Application.StartupPath & "\PhoenixCustomizer.exe"
         Dim CustomizerUpdate As String = localappdata & "\ValdaNix\Phoenix Customizer\PhoenixCustomizerSetup.msi"

@@ -60,6 +60,26 @@ Public Class CrashUpdateLicenceTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FailedDownloadKeepsItsMessageAndRunsNoInstaller()
+        Dim closed As New TcpListener(IPAddress.Loopback, 0)
+        closed.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CType(closed.LocalEndpoint, IPEndPoint).Port)
+        closed.Stop()
+        StartMainWindow().Settings_Update_Button.PerformClick()
+        Dim updater As UpdatingForm = MyProject.Forms.UpdatingForm
+        Try
+            ' Past the download, the tick would hand the install to cmd.exe and end the program.
+            Raise(updater, "Update_Timer_Tick", EventArgs.Empty)
+            Assert.EndsWith("ERROR CODE: 01", updater.Update_Message_Label.Text)
+            Assert.False(updater.Update_Timer.Enabled)
+            Assert.True(updater.Visible)
+        Finally
+            updater.Update_Timer.Stop()
+            MyProject.Forms.UpdatingForm = Nothing
+        End Try
+    End Sub
+
     <Theory>
     <InlineData(True)>
     <InlineData(False)>

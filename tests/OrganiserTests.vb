@@ -89,6 +89,18 @@ Public Class OrganiserTests
     End Sub
 
     <Fact>
+    Public Sub ResizeGripFollowsTheCursorAsItMovesWithTheForm()
+        Dim work As PhoenixOrganiserForm = Create("Work")
+        work.Resize_ToolStripMenuItem.PerformClick()
+        Dim start As Size = work.Size
+        Raise(work, "Resize_Form_Label_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 5, 0))
+        Raise(work, "Resize_Form_Label_MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 40, 15, 0))
+        ' The cursor stays put while the grip, docked to the bottom, has come down 10 under it.
+        Raise(work, "Resize_Form_Label_MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 40, 5, 0))
+        Assert.Equal(start + New Size(30, 10), work.Size)
+    End Sub
+
+    <Fact>
     Public Sub PageOptionsApplyAtLoad()
         Main.Phoenix_Organiser_Transparency_TrackBar.Value = 50
         Main.Phoenix_Organiser_Font_Color_ComboBox.Text = "Red"
@@ -130,11 +142,11 @@ Public Class OrganiserTests
     Public Sub WithUnfocus2TitleDoubleClickTogglesDesktopIcons()
         Main.Phoenix_Organiser_Unfocus2_CheckBox.Checked = True
         Dim work As PhoenixOrganiserForm = Create("Work")
-        Assert.True(DesktopIconsShown())
-        Raise(work, "Top_Title_Bar_Label_MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
         Assert.False(DesktopIconsShown())
         Raise(work, "Top_Title_Bar_Label_MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
         Assert.True(DesktopIconsShown())
+        Raise(work, "Top_Title_Bar_Label_MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+        Assert.False(DesktopIconsShown())
     End Sub
 
     <Fact>
@@ -142,6 +154,7 @@ Public Class OrganiserTests
         Directory.CreateDirectory(ConfigFolder)
         File.WriteAllLines(Path.Combine(ConfigFolder, "config.txt"), {
             "PhoenixOrganiserList=Games##0##Chess##/tmp/chess",
+            "PhoenixOrganiserList=Work Stuff##0##Plan##/tmp/plan",
             "PhoenixOrganiserList=Work##0####/tmp/nameless",
             "PhoenixOrganiserList=Work##1##Notes##/tmp/notes"})
         Dim work As PhoenixOrganiserForm = Create("Work")

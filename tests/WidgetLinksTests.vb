@@ -73,6 +73,7 @@ Public Class WidgetLinksTests
         Main.Phoenix_Links_Open_Button.PerformClick()
         Dim labels = MyProject.Forms.PhoenixLinksForm.Panel1.Controls.Cast(Of Label)()
         Assert.Equal({"Home", "Mail"}, labels.Select(Function(label) label.Text))
+        Assert.Equal({"Home", "Mail"}, labels.Select(Function(label) label.Name))
         Assert.Equal({New Point(10, 10), New Point(110, 10)}, labels.Select(Function(label) label.Location))
         Assert.Equal("/var/mail", labels.Last().Tag)
     End Sub
