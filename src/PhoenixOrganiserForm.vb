@@ -145,7 +145,7 @@ Public Class PhoenixOrganiserForm
             SetDesktopIconsVisibility(False)
         End If
         ' Specify the path to the external text file
-        Dim FilePath As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ValdaNix\Phoenix Customizer\config.txt"
+        Dim FilePath As String = localappdata & "\ValdaNix\Phoenix Customizer\config.txt"
 
         ' Any failure, such as a short line or a number that will not parse, leaves the loop.
         ' Lines after the bad one are not read.
@@ -153,24 +153,18 @@ Public Class PhoenixOrganiserForm
             ' Read each line in the file and process it
             For Each line As String In File.ReadLines(FilePath)
 
-                Dim ThisModule As String
-                Dim result As String = line
-                Dim searchString As String
-
-                searchString = line
-                ThisModule = result
-                Path.GetFileNameWithoutExtension(ThisModule)
+                Dim settingLine As String = line
                 ' Process the organiser items stored for this organiser
                 Dim pattern As String = "\b" & Regex.Escape("PhoenixOrganiserList=" & Me.Name & "##")
-                If Regex.IsMatch(searchString, pattern) Then
+                If Regex.IsMatch(line, pattern) Then
                     ' Replace the setting name with an empty string
-                    ThisModule = ThisModule.Replace("PhoenixOrganiserList=" & Me.Name, "")
+                    settingLine = settingLine.Replace("PhoenixOrganiserList=" & Me.Name, "")
 
                     ' Split the remaining text into its fields
                     Dim delimiter As String = "##"
                     ' After the key is removed, index 2 is the item's display name and image key,
                     ' and index 3 is its target path. A line with fewer than four fields throws.
-                    Dim fields() As String = ThisModule.Split(New String() {delimiter}, StringSplitOptions.None)
+                    Dim fields() As String = settingLine.Split(New String() {delimiter}, StringSplitOptions.None)
 
                     ' Add the item with its name and target path
                     Dim ListViewItem1 As ListViewItem = Nothing
@@ -187,12 +181,12 @@ Public Class PhoenixOrganiserForm
                             ' item stays in the list with no icon.
                             If Directory.Exists(fields(3)) Then
                                 Dim folderIcon As Icon = Icon.ExtractAssociatedIcon(Form1.Phoenix_Organiser_Custom_Folder_PictureBox.ImageLocation)
-                                ImageList1.Images.Add(fields(2), CType(folderIcon.ToBitmap(), Image))
+                                ImageList1.Images.Add(fields(2), folderIcon.ToBitmap())
                                 folderIcon.Dispose()
                             Else
-                                Dim Icon As Icon = Icon.ExtractAssociatedIcon(fields(3))
-                                ImageList1.Images.Add(fields(2), CType(Icon.ToBitmap(), Image))
-                                Icon.Dispose()
+                                Dim fileIcon As Icon = Icon.ExtractAssociatedIcon(fields(3))
+                                ImageList1.Images.Add(fields(2), fileIcon.ToBitmap())
+                                fileIcon.Dispose()
                             End If
                         Catch ex As Exception
                         End Try
@@ -202,15 +196,14 @@ Public Class PhoenixOrganiserForm
 
                 ' Process the size stored for this organiser
                 Dim pattern2 As String = "\b" & Regex.Escape("PhoenixOrganiserSize=" & Me.Name & "##")
-                If Regex.IsMatch(searchString, pattern2) Then
+                If Regex.IsMatch(line, pattern2) Then
                     ' Replace the setting name with an empty string
-                    ThisModule = ThisModule.Replace("PhoenixOrganiserSize=" & Me.Name, "")
+                    settingLine = settingLine.Replace("PhoenixOrganiserSize=" & Me.Name, "")
 
                     ' Split the remaining text into its fields
                     Dim delimiter As String = "##"
-                    ThisModule.Split(New String() {delimiter}, StringSplitOptions.None)
                     ' Index 1 is the width and index 2 is the height.
-                    Dim parts() As String = ThisModule.Split(New String() {delimiter}, StringSplitOptions.None)
+                    Dim parts() As String = settingLine.Split(New String() {delimiter}, StringSplitOptions.None)
 
                     ' Parse the width and height values
                     Dim width As Integer = Integer.Parse(parts(1))
@@ -222,14 +215,13 @@ Public Class PhoenixOrganiserForm
 
                 ' Process the position stored for this organiser
                 Dim pattern3 As String = "\b" & Regex.Escape("PhoenixOrganiserPosition=" & Me.Name & "##")
-                If Regex.IsMatch(searchString, pattern3) Then
+                If Regex.IsMatch(line, pattern3) Then
                     ' Replace the setting name with an empty string
-                    ThisModule = ThisModule.Replace("PhoenixOrganiserPosition=" & Me.Name, "")
+                    settingLine = settingLine.Replace("PhoenixOrganiserPosition=" & Me.Name, "")
 
                     ' Split the remaining text into its fields
                     Dim delimiter As String = "##"
-                    ThisModule.Split(New String() {delimiter}, StringSplitOptions.None)
-                    Dim parts() As String = ThisModule.Split(New String() {delimiter}, StringSplitOptions.None)
+                    Dim parts() As String = settingLine.Split(New String() {delimiter}, StringSplitOptions.None)
 
                     ' Parse the X and Y values
                     Dim PositionX As Integer = Integer.Parse(parts(1))
@@ -390,18 +382,17 @@ Public Class PhoenixOrganiserForm
         ' first icon stored under it.
         For Each targetPath As String In droppedPaths
             Dim fileName As String = Path.GetFileName(targetPath)
-            Dim filePath As String = Path.GetDirectoryName(targetPath)
 
             ' Get the icon for the file
             Try
                 If Directory.Exists(targetPath) Then
                     Dim folderIcon As Icon = Icon.ExtractAssociatedIcon(Form1.Phoenix_Organiser_Custom_Folder_PictureBox.ImageLocation)
-                    ImageList1.Images.Add(fileName, CType(folderIcon.ToBitmap(), Image))
+                    ImageList1.Images.Add(fileName, folderIcon.ToBitmap())
                     folderIcon.Dispose()
                 Else
-                    Dim Icon As Icon = Icon.ExtractAssociatedIcon(targetPath)
-                    ImageList1.Images.Add(fileName, CType(Icon.ToBitmap(), Image))
-                    Icon.Dispose()
+                    Dim fileIcon As Icon = Icon.ExtractAssociatedIcon(targetPath)
+                    ImageList1.Images.Add(fileName, fileIcon.ToBitmap())
+                    fileIcon.Dispose()
                 End If
             Catch ex As Exception
             End Try
@@ -467,11 +458,11 @@ Public Class PhoenixOrganiserForm
         If Collapse_ToolStripMenuItem.Text = "Collapse Organiser" Then
             ' A height of 20 equals the title bar height, so only the title remains visible.
             ' Uncollapsing always restores 260, not the height the panel had before.
-            Me.Height = "20"
+            Me.Height = 20
             Collapse_ToolStripMenuItem.Text = "Uncollapse Organiser"
         Else
             If Collapse_ToolStripMenuItem.Text = "Uncollapse Organiser" Then
-                Me.Height = "260"
+                Me.Height = 260
                 Collapse_ToolStripMenuItem.Text = "Collapse Organiser"
             End If
         End If
