@@ -42,26 +42,26 @@ Public Class PhoenixMenuForm
         ' The 420 and 280 offsets match this form's height and width, so the menu sits flush above
         ' or to the left of the taskbar form.
         If Form1.Phoenix_Taskbar_Position_ComboBox1.Text = "Screen Bottom" Then
-            Dim newX As Integer = Integer.Parse(PhoenixTaskbarForm.Location.X)
-            Dim newY As Integer = Integer.Parse(PhoenixTaskbarForm.Location.Y) - 420
+            Dim newX As Integer = PhoenixTaskbarForm.Location.X
+            Dim newY As Integer = PhoenixTaskbarForm.Location.Y - 420
             Me.Location = New Point(newX, newY)
         End If
         If Form1.Phoenix_Taskbar_Position_ComboBox1.Text = "Screen Top" Then
-            Dim newX As Integer = Integer.Parse(PhoenixTaskbarForm.Location.X)
-            Dim newY As Integer = Integer.Parse(PhoenixTaskbarForm.Location.Y) + 80
+            Dim newX As Integer = PhoenixTaskbarForm.Location.X
+            Dim newY As Integer = PhoenixTaskbarForm.Location.Y + 80
             Me.Location = New Point(newX, newY)
         End If
 
 
         If Form1.Phoenix_Taskbar_Position_ComboBox1.Text = "Screen Left" Then
-            Dim newX As Integer = Integer.Parse(PhoenixTaskbarForm.Location.X) + 110
-            Dim newY As Integer = Integer.Parse(PhoenixTaskbarForm.Location.Y)
+            Dim newX As Integer = PhoenixTaskbarForm.Location.X + 110
+            Dim newY As Integer = PhoenixTaskbarForm.Location.Y
             Me.Location = New Point(newX, newY)
         End If
 
         If Form1.Phoenix_Taskbar_Position_ComboBox1.Text = "Screen Right" Then
-            Dim newX As Integer = Integer.Parse(PhoenixTaskbarForm.Location.X) - 280
-            Dim newY As Integer = Integer.Parse(PhoenixTaskbarForm.Location.Y)
+            Dim newX As Integer = PhoenixTaskbarForm.Location.X - 280
+            Dim newY As Integer = PhoenixTaskbarForm.Location.Y
             Me.Location = New Point(newX, newY)
         End If
 

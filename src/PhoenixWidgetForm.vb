@@ -8,8 +8,7 @@ Public Class PhoenixWidgetForm
         Me.ListView1.ForeColor = Color.FromName(Form1.Phoenix_Widget_Font_Color_ComboBox.Text)
         Me.Top_Icon_PictureBox.Width = Form1.Phoenix_Widget_Size_TrackBar1.Value
         Me.Top_Icon_PictureBox.Height = Form1.Phoenix_Widget_Size_TrackBar1.Value
-        Dim PictureBoxBottom As String = Me.Top_Icon_PictureBox.Bottom
-        Me.ListView1.Location = New Point(0, PictureBoxBottom)
+        Me.ListView1.Location = New Point(0, Me.Top_Icon_PictureBox.Bottom)
         Me.Width = Form1.Phoenix_Widget_Size_TrackBar1.Value + 20
         Me.ListView1.Width = Me.Width
         Me.Height = Form1.Phoenix_Widget_Size_TrackBar2.Value + 20
@@ -22,7 +21,6 @@ Public Class PhoenixWidgetForm
         For Each RealListViewItem As ListViewItem In Form1.Phoenix_Widget_ListView1_Example.Items
             Dim realTag As String = CStr(RealListViewItem.Tag)
             'Get the real tag and text from the ListView.
-            Dim realText As String = RealListViewItem.Text()
             Dim keyname As String = RealListViewItem.ImageKey
             Dim MyListViewItem As ListViewItem = New ListViewItem(RealListViewItem.Text)
             MyListViewItem.ImageKey = keyname
@@ -47,7 +45,7 @@ Public Class PhoenixWidgetForm
         Next
     End Sub
 
-    Private mouseOffset As Object
+    Private mouseOffset As Point
 
     Private Sub Top_Icon_PictureBox_MouseMove(sender As Object, e As MouseEventArgs) Handles Top_Icon_PictureBox.MouseMove
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
