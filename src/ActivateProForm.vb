@@ -9,12 +9,12 @@ Public Class ActivateProForm
     ''' The form has no border, so dragging its body or the top bar moves the window. The grab point
     ''' is stored in client coordinates.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub ActivateProForm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         startPoint = e.Location
     End Sub
 
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub ActivateProForm_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If e.Button = MouseButtons.Left Then 'Check which button is being pressed.
             ' Grabbed at (10,5) and now at (15,8), the window moves 5 right and 3 down. The cursor
             ' then sits at the grab point again.

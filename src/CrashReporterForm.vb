@@ -5,11 +5,11 @@ Imports System.Drawing
 Public Class CrashReporterForm
     Dim startPoint As Point
 
-    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub CrashReporterForm_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         startPoint = e.Location
     End Sub
 
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub CrashReporterForm_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If e.Button = MouseButtons.Left Then
             Me.Location = New Point(Me.Left + e.X - startPoint.X, Me.Top + e.Y - startPoint.Y)
         End If
@@ -18,7 +18,7 @@ Public Class CrashReporterForm
         startPoint = e.Location
     End Sub
 
-    Private Sub Main_Top_Titlebar_Panel_Label_MouseMove(sender As Object, e As MouseEventArgs) Handles Main_Top_Titlebar_Panel.MouseMove
+    Private Sub Main_Top_Titlebar_Panel_MouseMove(sender As Object, e As MouseEventArgs) Handles Main_Top_Titlebar_Panel.MouseMove
         If e.Button = MouseButtons.Left Then
             Me.Location = New Point(Me.Left + e.X - startPoint.X, Me.Top + e.Y - startPoint.Y)
         End If

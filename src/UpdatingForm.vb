@@ -40,7 +40,7 @@ Public Class UpdatingForm
         psin.RedirectStandardOutput = True
         psin.UseShellExecute = False
         psin.CreateNoWindow = True
-        Dim psout = Process.Start(psin)
+        Process.Start(psin)
 
 
         Update_Timer.Stop()
@@ -62,7 +62,7 @@ Public Class UpdatingForm
         psin.RedirectStandardOutput = True
         psin.UseShellExecute = False
         psin.CreateNoWindow = True
-        Dim psout = Process.Start(psin)
+        Process.Start(psin)
 
 
         Update_Timer.Stop()
@@ -72,11 +72,11 @@ Public Class UpdatingForm
     End Sub
 
     Private startPoint As Point
-    Private Sub NewUpdateForm_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub UpdatingForm_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
         startPoint = e.Location
     End Sub
 
-    Private Sub NewUpdateForm_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub UpdatingForm_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
             Location = New Point(Left + e.X - startPoint.X, Top + e.Y - startPoint.Y)
         End If
